@@ -1,4 +1,4 @@
-' Stands in for the CAD host's Apprentice server: answers from the start folder.
+' Stands in for the CAD host's Apprentice server.
 Namespace Global.InventorApprentice
     Public Class ApprenticeServerComponent
         Public FileLocations As New FileLocations
