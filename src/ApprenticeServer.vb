@@ -55,6 +55,7 @@ Public Class Main
             frmMain.ShowDialog()
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
     End Sub
